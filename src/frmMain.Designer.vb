@@ -23,6 +23,11 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.AdaugãToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModificãToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MutãSusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MutãJosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
@@ -76,6 +81,7 @@ Partial Class frmMain
         Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader52 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader53 = New System.Windows.Forms.ColumnHeader()
+        Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'ListView1
@@ -84,10 +90,10 @@ Partial Class frmMain
         Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListView1.FullRowSelect = True
         Me.ListView1.GridLines = True
-        Me.ListView1.Location = New System.Drawing.Point(0, 0)
+        Me.ListView1.Location = New System.Drawing.Point(0, 24)
         Me.ListView1.MultiSelect = False
         Me.ListView1.Name = "ListView1"
-        Me.ListView1.Size = New System.Drawing.Size(792, 573)
+        Me.ListView1.Size = New System.Drawing.Size(792, 549)
         Me.ListView1.TabIndex = 0
         Me.ListView1.UseCompatibleStateImageBehavior = False
         Me.ListView1.View = System.Windows.Forms.View.Details
@@ -357,16 +363,50 @@ Partial Class frmMain
         Me.ColumnHeader53.Text = "Prb"
         Me.ColumnHeader53.Width = 40
         '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdaugãToolStripMenuItem, Me.ModificãToolStripMenuItem, Me.MutãSusToolStripMenuItem, Me.MutãJosToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(792, 24)
+        Me.MenuStrip1.TabIndex = 1
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'AdaugãToolStripMenuItem
+        '
+        Me.AdaugãToolStripMenuItem.Name = "AdaugãToolStripMenuItem"
+        Me.AdaugãToolStripMenuItem.Text = "&Adaugã..."
+        '
+        'ModificãToolStripMenuItem
+        '
+        Me.ModificãToolStripMenuItem.Name = "ModificãToolStripMenuItem"
+        Me.ModificãToolStripMenuItem.Text = "&Modificã..."
+        '
+        'MutãSusToolStripMenuItem
+        '
+        Me.MutãSusToolStripMenuItem.Name = "MutãSusToolStripMenuItem"
+        Me.MutãSusToolStripMenuItem.Text = "Mutã &sus"
+        '
+        'MutãJosToolStripMenuItem
+        '
+        Me.MutãJosToolStripMenuItem.Name = "MutãJosToolStripMenuItem"
+        Me.MutãJosToolStripMenuItem.Text = "Mutã &jos"
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 573)
         Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FCP - Foaie colectivã de prezentã"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
@@ -423,4 +463,9 @@ Partial Class frmMain
     Friend WithEvents ColumnHeader51 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader52 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader53 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents AdaugãToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModificãToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MutãSusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MutãJosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -8,6 +8,7 @@ Public Class MainFormTests
     ''' </summary>
     <Fact>
     Public Sub StartShowsTheEmptyListWithItsColumnsInOrder()
+        Global.FCP.My.Forms.frmMain = Nothing
         Dim app As Object = Global.FCP.My.Application
         Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
         app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
