@@ -7,7 +7,7 @@ Module General
                 .WriteLine("<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">")
                 .WriteLine("<html xmlns=""http://www.w3.org/1999/xhtml"">")
                 .WriteLine("<head>")
-                .WriteLine("<meta http-equiv=""Content-Type"" content=""text/html; charset=iso-8859-1"" />")
+                .WriteLine("<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8"" />")
                 .WriteLine("<title>" & sTitluTabel & "</title>")
                 .WriteLine("</head>")
                 .WriteLine("")

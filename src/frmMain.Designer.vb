@@ -28,6 +28,11 @@ Partial Class frmMain
         Me.ModificãToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MutãSusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MutãJosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExportãHTMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExportãTXTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TipãresteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.SaveFileDialog2 = New System.Windows.Forms.SaveFileDialog()
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
@@ -365,7 +370,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdaugãToolStripMenuItem, Me.ModificãToolStripMenuItem, Me.MutãSusToolStripMenuItem, Me.MutãJosToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdaugãToolStripMenuItem, Me.ModificãToolStripMenuItem, Me.MutãSusToolStripMenuItem, Me.MutãJosToolStripMenuItem, Me.ExportãHTMLToolStripMenuItem, Me.ExportãTXTToolStripMenuItem, Me.TipãresteToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(792, 24)
@@ -391,6 +396,31 @@ Partial Class frmMain
         '
         Me.MutãJosToolStripMenuItem.Name = "MutãJosToolStripMenuItem"
         Me.MutãJosToolStripMenuItem.Text = "Mutã &jos"
+        '
+        'ExportãHTMLToolStripMenuItem
+        '
+        Me.ExportãHTMLToolStripMenuItem.Name = "ExportãHTMLToolStripMenuItem"
+        Me.ExportãHTMLToolStripMenuItem.Text = "Exportã &HTML..."
+        '
+        'ExportãTXTToolStripMenuItem
+        '
+        Me.ExportãTXTToolStripMenuItem.Name = "ExportãTXTToolStripMenuItem"
+        Me.ExportãTXTToolStripMenuItem.Text = "Exportã T&XT..."
+        '
+        'TipãresteToolStripMenuItem
+        '
+        Me.TipãresteToolStripMenuItem.Name = "TipãresteToolStripMenuItem"
+        Me.TipãresteToolStripMenuItem.Text = "&Tipãreste..."
+        '
+        'SaveFileDialog1
+        '
+        Me.SaveFileDialog1.DefaultExt = "html"
+        Me.SaveFileDialog1.Filter = "Pagini HTML (*.html)|*.html"
+        '
+        'SaveFileDialog2
+        '
+        Me.SaveFileDialog2.DefaultExt = "txt"
+        Me.SaveFileDialog2.Filter = "Fisiere text (*.txt)|*.txt"
         '
         'frmMain
         '
@@ -468,4 +498,9 @@ Partial Class frmMain
     Friend WithEvents ModificãToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MutãSusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MutãJosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportãHTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportãTXTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TipãresteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
 End Class

@@ -24,4 +24,16 @@ Public Class frmMain
         MoveListViewItem(ListView1, sender Is MutãSusToolStripMenuItem)
     End Sub
 
+    Private Sub ExportãHTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportãHTMLToolStripMenuItem.Click
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then ExportaHTML(SaveFileDialog1.FileName, ListView1, "Foaie colectivã de prezentã")
+    End Sub
+
+    Private Sub ExportãTXTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportãTXTToolStripMenuItem.Click
+        If SaveFileDialog2.ShowDialog() = DialogResult.OK Then ExportaTXT(SaveFileDialog2.FileName, ListView1, "Foaie colectivã de prezentã")
+    End Sub
+
+    Private Sub TipãresteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipãresteToolStripMenuItem.Click
+        frmTipOpt.ShowDialog()
+    End Sub
+
 End Class

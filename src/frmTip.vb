@@ -64,6 +64,9 @@ Public Class frmTip
             ' This copies the printer chosen in the dialog onto the document before the pages are
             ' rendered.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            ' Mono's preview control leaves its PreviewPrintController on the document, so without
+            ' this the pages would be rendered into the preview again instead of to the printer.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
             ' Print replays PrintPage from pageCount 0. This works because the last preview render
             ' reset the counters.
             PrintDocument1.Print()
@@ -198,8 +201,8 @@ Public Class frmTip
         e.Graphics.DrawString("Foaie colectivã de prezentã", fontTitle, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 260, yPos + 60, 350, 20)
-        ' Month and year are taken from frmTipOpt as typed and joined as is.
-        e.Graphics.DrawString("pe luna " & frmTipOpt.TextBox3.Text & "anul " & frmTipOpt.TextBox4.Text, font, Brushes.Black, rectF, format)
+        ' Month and year are taken from frmTipOpt as typed, with a space between the month and "anul".
+        e.Graphics.DrawString("pe luna " & frmTipOpt.TextBox3.Text & " anul " & frmTipOpt.TextBox4.Text, font, Brushes.Black, rectF, format)
 
         format.Alignment = StringAlignment.Near
         ' There are two legend columns at x offsets 622 and 800, with five codes each. Their order

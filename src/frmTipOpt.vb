@@ -13,8 +13,11 @@ Public Class frmTipOpt
         If TextBox3.Text.Length = 0 Then TextBox3.Select() : MsgBox("Vã rog introduceti luna pentru care s-a întocmit foaia colectivã de prezentã!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Eroare") : Exit Sub
         If TextBox4.Text.Length = 0 Then TextBox4.Select() : MsgBox("Vã rog introduceti anul pentru care s-a întocmit foaia colectivã de prezentã!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Eroare") : Exit Sub
 
-        ' Modal, so this handler returns only after frmTip closes.
+        ' Modal, so this handler returns only after frmTip closes. frmTip's FormClosing closes
+        ' this form too, but Mono ignores a Close of a form that another modal form has disabled,
+        ' so the form also closes itself here.
         frmTip.ShowDialog()
+        Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

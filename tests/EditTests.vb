@@ -4,25 +4,8 @@ Public Class EditTests
 
     Public Sub New()
         main.Show()
-        main.ListView1.Items.Clear()
+        Fill(0)
     End Sub
-
-    ''' <summary>
-    ''' Row r's value in column c: the day columns (5 to 19, 21 to 36) take an hour count from
-    ''' their combos' list, the others "r1c0", "r1c1" ...
-    ''' </summary>
-    Private Function Value(ByVal r As Integer, ByVal c As Integer) As String
-        If (c >= 5 AndAlso c <= 19) OrElse (c >= 21 AndAlso c <= 36) Then Return CStr((r + c) Mod 12 + 1)
-        Return "r" & r & "c" & c
-    End Function
-
-    Private Sub AddRow(ByVal r As Integer)
-        main.ListView1.Items.Add(New ListViewItem(Enumerable.Range(0, 53).Select(Function(c) Value(r, c)).ToArray()))
-    End Sub
-
-    Private Function Row(ByVal i As Integer) As String()
-        Return main.ListView1.Items(i).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
-    End Function
 
     <Fact>
     Public Sub AddAppendsARowWithTheFieldsInColumnOrder()
@@ -49,7 +32,7 @@ Public Class EditTests
 
     <Fact>
     Public Sub ModifyShowsTheSelectedRowAndChangesOnlyIt()
-        For r As Integer = 0 To 2 : AddRow(r) : Next
+        Fill(3)
         main.ListView1.Items(1).Selected = True
         Dim seen = WhileOpen(Sub() main.ModificãToolStripMenuItem.PerformClick(),
             Sub(f)
@@ -72,7 +55,7 @@ Public Class EditTests
 
     <Fact>
     Public Sub MoveSwapsWholeRowsAndStopsAtTheEnds()
-        For r As Integer = 0 To 2 : AddRow(r) : Next
+        Fill(3)
         Dim original = Enumerable.Range(0, 3).Select(Function(i) Row(i)).ToArray()
         main.ListView1.Items(1).Selected = True
         main.MutãSusToolStripMenuItem.PerformClick()
@@ -88,7 +71,7 @@ Public Class EditTests
 
     <Fact>
     Public Sub WithNoRowSelectedModifyAndMoveShowTheErrorOnly()
-        For r As Integer = 0 To 1 : AddRow(r) : Next
+        Fill(2)
         For Each item As ToolStripMenuItem In {main.ModificãToolStripMenuItem, main.MutãSusToolStripMenuItem, main.MutãJosToolStripMenuItem}
             Assert.Equal({"Eroare"}, WhileOpen(Sub() item.PerformClick()))
         Next
