@@ -22,15 +22,17 @@ Public Class frmMod
 
     Private Sub frmMod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim c() As Control = Campuri()
+        Dim row As ListViewItem = frmMain.ListView1.SelectedItems(0)
         For i As Integer = 0 To c.Length - 1
-            c(i).Text = frmMain.ListView1.SelectedItems(0).SubItems(i).Text
+            c(i).Text = row.SubItems(i).Text
         Next
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim c() As Control = Campuri()
+        Dim row As ListViewItem = frmMain.ListView1.SelectedItems(0)
         For i As Integer = 0 To c.Length - 1
-            frmMain.ListView1.SelectedItems(0).SubItems(i).Text = c(i).Text
+            row.SubItems(i).Text = c(i).Text
         Next
     End Sub
 
