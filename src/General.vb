@@ -23,7 +23,7 @@ Module General
                     ' Each item needs at least as many subitems as there are columns; a shorter
                     ' item makes SubItems(j) throw partway through the file.
                     For j As Integer = 0 To lvTheListView.Columns.Count - 1
-                        .WriteLine("    <td>" & lvTheListView.Items.Item(i).SubItems(j).Text & "</td>")
+                        .WriteLine("    <td>" & lvTheListView.Items.Item(i).SubItems(j).Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") & "</td>")
                     Next
                     .WriteLine("  </tr>")
                 Next
@@ -91,7 +91,8 @@ Module General
 
                 Next
 
-                ' Select item above
+                ' Select item above instead of this one
+                lv.Items(position).Selected = False
                 lv.Items(position - 1).Selected = True
 
                 ' Refresh and focus
@@ -122,7 +123,8 @@ Module General
 
                 Next
 
-                ' Select item below
+                ' Select item below instead of this one
+                lv.Items(position).Selected = False
                 lv.Items(position + 1).Selected = True
 
                 ' Refresh and focus

@@ -39,7 +39,7 @@ Public Class frmTip
         ' The table reaches x 1035, which is 10.35 inches in print units. That is wider than a
         ' portrait letter or A4 page, so the layout depends on landscape.
         PrintDocument1.DefaultPageSettings.Landscape = True
-        PrintDocument1.DocumentName = CInt(Math.Ceiling(frmMain.ListView1.Items.Count / 21))
+        PrintDocument1.DocumentName = CInt(Math.Ceiling(frmMain.ListView1.Items.Count / 22))
 
     End Sub
 
@@ -105,7 +105,9 @@ Public Class frmTip
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
-        ' Both values are 0-based, so the last page of 3 is index 2.
+        ' Both values are 0-based, so the last page of 3 is index 2. With no page counted yet, or
+        ' none for an empty list, the page shown stays the first.
+        If nNrOfPages = 0 Then Exit Sub
         PrintPreviewControl1.StartPage = nNrOfPages - 1
         DisplayPage = nNrOfPages - 1
         ToolStripStatusLabel1.Text = "Pagina curentã: " & DisplayPage + 1
@@ -782,6 +784,7 @@ Public Class frmTip
             pageTotal = 0
             lineCount = 1
             e.HasMorePages = False
+            fontTitle.Dispose() : fontAntet.Dispose() : font.Dispose() : font1.Dispose() : format.Dispose()
             Exit Sub
         End If
         'aici se completeaza tabelul
@@ -1021,6 +1024,7 @@ Public Class frmTip
                 pageTotal = 0
                 lineCount = 1
                 e.HasMorePages = False
+                fontTitle.Dispose() : fontAntet.Dispose() : font.Dispose() : font1.Dispose() : format.Dispose()
                 Exit Sub
             End If
             ' This must match the grid row formula above. For example, lineCount 3 gives 35 + 72 +
@@ -1257,6 +1261,7 @@ Public Class frmTip
             lineCount = 1
             e.HasMorePages = False
         End If
+        fontTitle.Dispose() : fontAntet.Dispose() : font.Dispose() : font1.Dispose() : format.Dispose()
 
 
     End Sub

@@ -67,6 +67,14 @@ Public Class EditTests
         Assert.Equal({original(0), original(2), original(1)}, {Row(0), Row(1), Row(2)})
         main.MutãJosToolStripMenuItem.PerformClick()
         Assert.Equal({original(0), original(2), original(1)}, {Row(0), Row(1), Row(2)})
+
+        Dim list As New ListView With {.MultiSelect = True}
+        list.CreateControl()
+        list.Items.AddRange({New ListViewItem("a"), New ListViewItem("b"), New ListViewItem("c")})
+        list.Items(0).Selected = True
+        Global.FCP.MoveListViewItem(list, False)
+        Global.FCP.MoveListViewItem(list, False)
+        Assert.Equal({"b", "c", "a"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
     End Sub
 
     <Fact>

@@ -74,6 +74,23 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub LastPageOfAnEmptyListStaysOnItsOnlyPage()
+        Fill(0)
+        Dim opt = FilledOptions()
+        opt.Show()
+        Dim label As String = Nothing
+        WhileOpen(Sub() opt.Button1.PerformClick(),
+            Sub(t)
+                Dim tip As Global.FCP.frmTip = t
+                Application.DoEvents()
+                tip.ToolStripButton5.PerformClick()
+                label = tip.ToolStripStatusLabel1.Text
+                tip.ToolStripButton7.PerformClick()
+            End Sub)
+        Assert.Equal("Pagina curentã: 1", label)
+    End Sub
+
+    <Fact>
     Public Sub PrintWritesEveryPageLandscapeOnThePrinter()
         Fill(25)
         Dim opt = FilledOptions()
