@@ -167,7 +167,7 @@ Public Class frmTip
         Dim font As New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Point)
         Dim font1 As New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point)
         Dim rectF As RectangleF
-        Dim lineHeight As Integer
+        Dim lineTop As Integer
         Dim i As Integer
 
         ' pageTotal is 0 only at the start of a render, because every path that ends a job sets it
@@ -610,167 +610,167 @@ Public Class frmTip
         For i = 0 To linesPerPage
             ' Use the same formula as the fill loop so that text sits inside its grid row. Row i
             ' starts at 35 + i * 24 + 170.
-            lineHeight = yPos + i * 24 + 170
-            rectF = New RectangleF(xPos, lineHeight, 1000, 24)
+            lineTop = yPos + i * 24 + 170
+            rectF = New RectangleF(xPos, lineTop, 1000, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos, lineHeight, 16, 24)
+            rectF = New RectangleF(xPos, lineTop, 16, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 16, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 16, lineTop, 32, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 48, lineHeight, 140, 24)
+            rectF = New RectangleF(xPos + 48, lineTop, 140, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 188, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 188, lineTop, 32, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 220, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 220, lineTop, 32, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 252, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 252, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 266, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 266, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 280, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 280, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 294, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 294, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 308, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 308, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 322, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 322, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 336, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 336, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 350, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 350, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 364, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 364, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 378, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 378, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 392, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 392, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 406, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 406, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 420, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 420, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 434, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 434, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 448, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 448, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 462, lineHeight, 38, 24)
+            rectF = New RectangleF(xPos + 462, lineTop, 38, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 500, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 500, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 514, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 514, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 528, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 528, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 542, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 542, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 556, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 556, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 570, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 570, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 584, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 584, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 598, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 598, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 612, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 612, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 626, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 626, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 640, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 640, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 654, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 654, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 668, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 668, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 682, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 682, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 696, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 696, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 710, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 710, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 724, lineHeight, 34, 24)
+            rectF = New RectangleF(xPos + 724, lineTop, 34, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 758, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 758, lineTop, 17, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 775, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 775, lineTop, 17, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 792, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 792, lineTop, 17, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 809, lineHeight, 34, 24)
+            rectF = New RectangleF(xPos + 809, lineTop, 34, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 843, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 843, lineTop, 17, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 860, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 860, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 874, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 874, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 888, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 888, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 902, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 902, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 916, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 916, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 930, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 930, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 944, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 944, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 958, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 958, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 972, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 972, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
-            rectF = New RectangleF(xPos + 986, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 986, lineTop, 14, 24)
             e.Graphics.DrawRectangle(Pens.Black, Rectangle.Truncate(rectF))
 
 
@@ -788,34 +788,34 @@ Public Class frmTip
             Exit Sub
         End If
         'aici se completeaza tabelul
-        lineHeight = yPos + 170
+        lineTop = yPos + 170
         ' The first fill row sits at yPos + 170, the same y as grid row 0.
-        rectF = New RectangleF(xPos, lineHeight, 16, 24)
+        rectF = New RectangleF(xPos, lineTop, 16, 24)
         ' The first row of the page is item pageCount * 22; for example, page 1 starts at item 22.
         ' It is drawn apart from the loop so that the loop can cover lineCount 1 to 21.
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 16, lineHeight, 32, 24)
+        rectF = New RectangleF(xPos + 16, lineTop, 32, 24)
         ' Each item must have SubItems up to index 52, which is 53 values with its Text. A shorter
         ' item throws here and stops the page. Index k lands in the column drawn at the same x
         ' offset in the header and grid.
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(1).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 48, lineHeight, 140, 24)
+        rectF = New RectangleF(xPos + 48, lineTop, 140, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(2).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 188, lineHeight, 32, 24)
+        rectF = New RectangleF(xPos + 188, lineTop, 32, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(3).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 220, lineHeight, 32, 24)
+        rectF = New RectangleF(xPos + 220, lineTop, 32, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(4).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 252, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 252, lineTop, 14, 24)
         ' SubItems 5 to 19 are days 1 to 15, 20 is the 1-15 total, 21 to 36 are days 16 to 31, and
         ' 37 is the worked-hours total. The three worked-hours subcolumns are 38 to 40, the
         ' non-worked total is 41, and the interruption is 42. SubItems 43 to 52 are the ten
@@ -823,191 +823,191 @@ Public Class frmTip
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(5).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 266, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 266, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(6).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 280, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 280, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(7).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 294, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 294, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(8).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 308, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 308, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(9).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 322, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 322, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(10).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 336, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 336, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(11).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 350, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 350, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(12).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 364, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 364, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(13).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 378, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 378, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(14).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 392, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 392, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(15).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 406, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 406, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(16).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 420, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 420, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(17).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 434, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 434, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(18).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 448, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 448, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(19).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 462, lineHeight, 38, 24)
+        rectF = New RectangleF(xPos + 462, lineTop, 38, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(20).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 500, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 500, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(21).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 514, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 514, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(22).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 528, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 528, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(23).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 542, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 542, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(24).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 556, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 556, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(25).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 570, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 570, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(26).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 584, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 584, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(27).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 598, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 598, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(28).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 612, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 612, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(29).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 626, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 626, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(30).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 640, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 640, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(31).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 654, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 654, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(32).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 668, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 668, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(33).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 682, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 682, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(34).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 696, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 696, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(35).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 710, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 710, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(36).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 724, lineHeight, 34, 24)
+        rectF = New RectangleF(xPos + 724, lineTop, 34, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(37).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 758, lineHeight, 17, 24)
+        rectF = New RectangleF(xPos + 758, lineTop, 17, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(38).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 775, lineHeight, 17, 24)
+        rectF = New RectangleF(xPos + 775, lineTop, 17, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(39).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 792, lineHeight, 17, 24)
+        rectF = New RectangleF(xPos + 792, lineTop, 17, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(40).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 809, lineHeight, 34, 24)
+        rectF = New RectangleF(xPos + 809, lineTop, 34, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(41).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 843, lineHeight, 17, 24)
+        rectF = New RectangleF(xPos + 843, lineTop, 17, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(42).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 860, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 860, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(43).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 874, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 874, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(44).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 888, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 888, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(45).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 902, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 902, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(46).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 916, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 916, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(47).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 930, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 930, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(48).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 944, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 944, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(49).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 958, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 958, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(50).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 972, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 972, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(51).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-        rectF = New RectangleF(xPos + 986, lineHeight, 14, 24)
+        rectF = New RectangleF(xPos + 986, lineTop, 14, 24)
         sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(52).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
@@ -1029,217 +1029,217 @@ Public Class frmTip
             End If
             ' This must match the grid row formula above. For example, lineCount 3 gives 35 + 72 +
             ' 170 = 277.
-            lineHeight = yPos + lineCount * 24 + 170
-            rectF = New RectangleF(xPos, lineHeight, 16, 24)
+            lineTop = yPos + lineCount * 24 + 170
+            rectF = New RectangleF(xPos, lineTop, 16, 24)
             ' For example, page 1 with lineCount 5 reads item 22 + 5 = 27.
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 16, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 16, lineTop, 32, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(1).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 48, lineHeight, 140, 24)
+            rectF = New RectangleF(xPos + 48, lineTop, 140, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(2).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 188, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 188, lineTop, 32, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(3).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 220, lineHeight, 32, 24)
+            rectF = New RectangleF(xPos + 220, lineTop, 32, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(4).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 252, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 252, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(5).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 266, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 266, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(6).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 280, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 280, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(7).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 294, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 294, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(8).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 308, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 308, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(9).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 322, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 322, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(10).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 336, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 336, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(11).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 350, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 350, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(12).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 364, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 364, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(13).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 378, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 378, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(14).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 392, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 392, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(15).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 406, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 406, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(16).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 420, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 420, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(17).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 434, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 434, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(18).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 448, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 448, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(19).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 462, lineHeight, 38, 24)
+            rectF = New RectangleF(xPos + 462, lineTop, 38, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(20).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 500, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 500, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(21).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 514, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 514, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(22).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 528, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 528, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(23).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 542, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 542, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(24).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 556, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 556, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(25).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 570, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 570, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(26).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 584, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 584, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(27).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 598, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 598, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(28).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 612, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 612, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(29).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 626, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 626, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(30).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 640, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 640, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(31).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 654, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 654, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(32).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 668, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 668, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(33).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 682, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 682, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(34).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 696, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 696, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(35).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 710, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 710, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(36).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 724, lineHeight, 34, 24)
+            rectF = New RectangleF(xPos + 724, lineTop, 34, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(37).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 758, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 758, lineTop, 17, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(38).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 775, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 775, lineTop, 17, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(39).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 792, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 792, lineTop, 17, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(40).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 809, lineHeight, 34, 24)
+            rectF = New RectangleF(xPos + 809, lineTop, 34, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(41).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 843, lineHeight, 17, 24)
+            rectF = New RectangleF(xPos + 843, lineTop, 17, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(42).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 860, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 860, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(43).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 874, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 874, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(44).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 888, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 888, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(45).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 902, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 902, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(46).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 916, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 916, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(47).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 930, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 930, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(48).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 944, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 944, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(49).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 958, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 958, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(50).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 972, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 972, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(51).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
-            rectF = New RectangleF(xPos + 986, lineHeight, 14, 24)
+            rectF = New RectangleF(xPos + 986, lineTop, 14, 24)
             sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(52).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
