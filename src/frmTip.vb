@@ -18,9 +18,10 @@ Public Class frmTip
     ''' </summary>
     Dim nNrOfPages As Integer
     ''' <summary>
-    ''' This is one less than the rows per page: the first row is drawn apart from the loop.
+    ''' The 0-based index of a page's last row, so one less than the rows per page: the first row
+    ''' is drawn apart from the loop.
     ''' </summary>
-    Dim linesPerPage As Integer
+    Dim lastLine As Integer
 
     ''' <summary>
     ''' Closing this form also closes frmTipOpt, whose text boxes feed the page header.
@@ -173,11 +174,11 @@ Public Class frmTip
         ' pageTotal is 0 only at the start of a render, because every path that ends a job sets it
         ' back to 0. So the total is computed once per run, on the first page.
         If pageTotal = 0 Then
-            linesPerPage = 21
-            ' Each page holds linesPerPage + 1 = 22 rows: one drawn before the fill loop and 21
+            lastLine = 21
+            ' Each page holds lastLine + 1 = 22 rows: one drawn before the fill loop and 21
             ' inside it. For example, 45 items give Ceiling(45 / 22) = 3 pages holding items 0-21,
             ' 22-43 and 44. The Double from Ceiling is narrowed to Integer on assignment.
-            pageTotal = Math.Ceiling(frmMain.ListView1.Items.Count / (linesPerPage + 1))
+            pageTotal = Math.Ceiling(frmMain.ListView1.Items.Count / (lastLine + 1))
             ' nNrOfPages keeps the total for the navigation buttons, because pageTotal is cleared
             ' when each render ends.
             nNrOfPages = pageTotal
@@ -604,10 +605,10 @@ Public Class frmTip
         e.Graphics.DrawString("Prb", font1, Brushes.Black, 0, 0)
         e.Graphics.ResetTransform()
 
-        ' This draws linesPerPage + 1 = 22 row outlines, 24 high, from y 205 (yPos + 170) down.
+        ' This draws lastLine + 1 = 22 row outlines, 24 high, from y 205 (yPos + 170) down.
         ' The last row spans 709 to 733, just above the footer text at 735. More rows would run
         ' into the footer.
-        For i = 0 To linesPerPage
+        For i = 0 To lastLine
             ' Use the same formula as the fill loop so that text sits inside its grid row. Row i
             ' starts at 35 + i * 24 + 170.
             lineTop = yPos + i * 24 + 170
@@ -779,7 +780,7 @@ Public Class frmTip
         ' pageCount * 22, equals the item count; lineCount is still 1 here. With pageTotal
         ' computed as above, that happens for an empty list. The page then keeps its header and 22
         ' empty grid rows, shows "Pagina 1 din 0", and ends the job.
-        If pageCount * (linesPerPage + 1) + lineCount = frmMain.ListView1.Items.Count + 1 Then
+        If pageCount * (lastLine + 1) + lineCount = frmMain.ListView1.Items.Count + 1 Then
             pageCount = 0
             pageTotal = 0
             lineCount = 1
@@ -793,26 +794,26 @@ Public Class frmTip
         rectF = New RectangleF(xPos, lineTop, 16, 24)
         ' The first row of the page is item pageCount * 22; for example, page 1 starts at item 22.
         ' It is drawn apart from the loop so that the loop can cover lineCount 1 to 21.
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 16, lineTop, 32, 24)
         ' Each item must have SubItems up to index 52, which is 53 values with its Text. A shorter
         ' item throws here and stops the page. Index k lands in the column drawn at the same x
         ' offset in the header and grid.
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(1).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(1).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 48, lineTop, 140, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(2).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(2).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 188, lineTop, 32, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(3).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(3).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 220, lineTop, 32, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(4).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(4).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 252, lineTop, 14, 24)
@@ -820,206 +821,206 @@ Public Class frmTip
         ' 37 is the worked-hours total. The three worked-hours subcolumns are 38 to 40, the
         ' non-worked total is 41, and the interruption is 42. SubItems 43 to 52 are the ten
         ' absence codes in legend order, from Co to Prb.
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(5).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(5).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 266, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(6).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(6).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 280, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(7).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(7).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 294, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(8).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(8).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 308, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(9).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(9).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 322, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(10).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(10).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 336, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(11).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(11).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 350, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(12).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(12).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 364, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(13).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(13).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 378, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(14).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(14).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 392, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(15).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(15).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 406, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(16).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(16).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 420, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(17).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(17).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 434, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(18).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(18).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 448, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(19).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(19).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 462, lineTop, 38, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(20).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(20).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 500, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(21).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(21).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 514, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(22).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(22).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 528, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(23).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(23).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 542, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(24).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(24).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 556, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(25).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(25).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 570, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(26).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(26).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 584, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(27).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(27).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 598, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(28).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(28).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 612, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(29).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(29).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 626, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(30).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(30).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 640, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(31).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(31).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 654, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(32).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(32).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 668, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(33).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(33).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 682, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(34).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(34).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 696, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(35).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(35).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 710, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(36).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(36).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 724, lineTop, 34, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(37).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(37).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 758, lineTop, 17, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(38).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(38).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 775, lineTop, 17, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(39).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(39).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 792, lineTop, 17, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(40).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(40).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 809, lineTop, 34, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(41).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(41).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 843, lineTop, 17, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(42).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(42).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 860, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(43).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(43).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 874, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(44).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(44).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 888, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(45).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(45).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 902, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(46).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(46).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 916, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(47).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(47).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 930, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(48).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(48).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 944, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(49).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(49).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 958, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(50).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(50).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 972, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(51).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(51).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         rectF = New RectangleF(xPos + 986, lineTop, 14, 24)
-        sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1)).SubItems(52).Text
+        sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1)).SubItems(52).Text
         e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
 
         ' lineCount 1 to 21 are the remaining rows of the page. Row index = pageCount * 22 +
         ' lineCount.
-        For lineCount = 1 To linesPerPage
+        For lineCount = 1 To lastLine
             ' This stops as soon as the next row index would equal the item count. For example,
             ' with 45 items, page 2 draws item 44 before the loop, then lineCount 1 gives 44 + 1 =
             ' 45 and the page ends. The counters are reset so the next preview or print starts
             ' again from page 0.
-            If pageCount * (linesPerPage + 1) + lineCount = frmMain.ListView1.Items.Count Then
+            If pageCount * (lastLine + 1) + lineCount = frmMain.ListView1.Items.Count Then
                 pageCount = 0
                 pageTotal = 0
                 lineCount = 1
@@ -1032,215 +1033,215 @@ Public Class frmTip
             lineTop = yPos + lineCount * 24 + 170
             rectF = New RectangleF(xPos, lineTop, 16, 24)
             ' For example, page 1 with lineCount 5 reads item 22 + 5 = 27.
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 16, lineTop, 32, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(1).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(1).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 48, lineTop, 140, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(2).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(2).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 188, lineTop, 32, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(3).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(3).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 220, lineTop, 32, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(4).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(4).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 252, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(5).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(5).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 266, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(6).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(6).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 280, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(7).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(7).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 294, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(8).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(8).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 308, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(9).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(9).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 322, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(10).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(10).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 336, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(11).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(11).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 350, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(12).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(12).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 364, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(13).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(13).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 378, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(14).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(14).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 392, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(15).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(15).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 406, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(16).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(16).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 420, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(17).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(17).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 434, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(18).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(18).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 448, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(19).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(19).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 462, lineTop, 38, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(20).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(20).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 500, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(21).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(21).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 514, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(22).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(22).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 528, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(23).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(23).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 542, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(24).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(24).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 556, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(25).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(25).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 570, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(26).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(26).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 584, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(27).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(27).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 598, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(28).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(28).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 612, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(29).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(29).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 626, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(30).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(30).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 640, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(31).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(31).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 654, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(32).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(32).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 668, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(33).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(33).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 682, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(34).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(34).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 696, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(35).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(35).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 710, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(36).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(36).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 724, lineTop, 34, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(37).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(37).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 758, lineTop, 17, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(38).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(38).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 775, lineTop, 17, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(39).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(39).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 792, lineTop, 17, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(40).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(40).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 809, lineTop, 34, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(41).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(41).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 843, lineTop, 17, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(42).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(42).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 860, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(43).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(43).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 874, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(44).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(44).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 888, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(45).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(45).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 902, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(46).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(46).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 916, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(47).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(47).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 930, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(48).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(48).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 944, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(49).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(49).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 958, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(50).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(50).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 972, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(51).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(51).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
             rectF = New RectangleF(xPos + 986, lineTop, 14, 24)
-            sLine = frmMain.ListView1.Items(pageCount * (linesPerPage + 1) + lineCount).SubItems(52).Text
+            sLine = frmMain.ListView1.Items(pageCount * (lastLine + 1) + lineCount).SubItems(52).Text
             e.Graphics.DrawString(sLine, font1, Brushes.Black, rectF, format)
 
         Next lineCount
